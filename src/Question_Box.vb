@@ -347,8 +347,6 @@ Public Class Question_Box
 
             FileDir = My.Application.Info.DirectoryPath & "\Questions\"
 
-            Reader = New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\asked.txt")
-
             foundindex = 0
             Confirm = False
 
@@ -367,6 +365,7 @@ Public Class Question_Box
             Randomize()
 
             If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\asked.txt") Then
+                Reader = New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\asked.txt")
 
                 Do
                     line_2 = Reader.ReadLine()
@@ -374,15 +373,13 @@ Public Class Question_Box
                     besaveed(index) = line_2
                     index = index + 1
                 Loop Until line_2 = Nothing
-
+                Reader.Close()
 
             Else
 
                 Confirm = False
 
             End If
-
-            Reader.Close()
 
             Readr = New System.IO.StreamReader(FileDir & ".QUS")
 
@@ -674,9 +671,9 @@ Errorhandler:
         Dim Path As String = My.Application.Info.DirectoryPath
         Dim Winner As String
 
-        If ((QB.Text <> "WRONG ANSWER! NO GIFTS LEFT...") Or _
-           (QB.Text <> "WRONG ANSWER! GIFT USED...") Or _
-           (QB.Text <> "CORRECT ANSWER!") Or _
+        If ((QB.Text <> "WRONG ANSWER! NO GIFTS LEFT...") And _
+           (QB.Text <> "WRONG ANSWER! GIFT USED...") And _
+           (QB.Text <> "CORRECT ANSWER!") And _
            (QB.Text <> "")) AndAlso e.KeyChar = ChrW(13) Then
             If User_Answer.Text = Label8.Text Then
 

@@ -1,0 +1,90 @@
+Imports System.Reflection
+Imports System.Threading
+
+' Runs the program as its My.MyApplication does, on a UI thread of its own, and lets a test work its windows.
+Public NotInheritable Class RunningApp
+    Implements IDisposable
+
+    Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    Public Shared ReadOnly Asked As String = IO.Path.Combine(Folder, "asked.txt")
+    Private ReadOnly ui As Thread
+    Public ReadOnly Splash As Splash
+    Public ReadOnly Box As Question_Box
+
+    Public Sub New()
+        IO.File.Delete(Asked)
+        ui = New Thread(Sub() Call New Global.Trivia_Monster.My.MyApplication().Run(New String() {}))
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Splash = WaitFor(Function() Find(Of Splash)())
+        Box = WaitFor(Function() Find(Of Question_Box)())
+        WaitFor(Function() Read(Function() Box.Visible))
+    End Sub
+
+    Public Shared Function Find(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    Public Shared Function WaitFor(Of T)(probe As Func(Of T), Optional seconds As Integer = 30) As T
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do
+            Dim found = probe()
+            If found IsNot Nothing AndAlso Not found.Equals(False) Then Return found
+            If DateTime.Now > until Then Throw New TimeoutException("waited " & seconds & "s in vain")
+            Thread.Sleep(50)
+        Loop
+    End Function
+
+    ' Runs on the UI thread and waits for it: for work that opens no dialog.
+    Public Function Read(Of T)(work As Func(Of T)) As T
+        Return CType(Box.Invoke(work), T)
+    End Function
+
+    Public Sub Act(work As Action)
+        Box.Invoke(work)
+    End Sub
+
+    ' Starts work on the UI thread without waiting: for work that opens a dialog.
+    Public Sub Post(work As Action)
+        Box.BeginInvoke(work)
+    End Sub
+
+    Public Sub Click(button As Button)
+        Post(Sub() button.PerformClick())
+    End Sub
+
+    ' Presses a key in the answer box as the keyboard does.
+    Public Sub Press(key As Char)
+        Post(Sub() GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).
+                 Invoke(Box.User_Answer, New Object() {New KeyPressEventArgs(key)}))
+    End Sub
+
+    ' Waits for the next message box or input box, types into it, answers it and returns its message.
+    Public Function Answer(result As DialogResult, Optional typed As String = Nothing) As String
+        Dim dialog = WaitFor(Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal))
+        Dim message As String = Nothing
+        dialog.Invoke(Sub()
+                          Dim field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                          message = If(field IsNot Nothing, CStr(field.GetValue(dialog)), dialog.Controls.OfType(Of Label)().First().Text)
+                          If typed IsNot Nothing Then dialog.Controls.OfType(Of TextBox)().First().Text = typed
+                          dialog.DialogResult = result
+                      End Sub)
+        WaitFor(Function() Not Application.OpenForms.OfType(Of Form)().Contains(dialog))
+        Return message
+    End Function
+
+    Public ReadOnly Property Ended As Boolean
+        Get
+            Return ui.Join(10000)
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If ui.IsAlive AndAlso Application.OpenForms.Count > 0 Then
+            Application.OpenForms(0).BeginInvoke(Sub() Application.OpenForms.OfType(Of Form)().ToList().ForEach(Sub(f) f.Close()))
+        End If
+        ui.Join(10000)
+        IO.File.Delete(Asked)
+    End Sub
+End Class
