@@ -38,11 +38,18 @@ Public NotInheritable Class RunningApp
 
     ' Runs on the UI thread and waits for it: for work that opens no dialog.
     Public Function Read(Of T)(work As Func(Of T)) As T
-        Return CType(Box.Invoke(work), T)
+        Dim pending = Box.BeginInvoke(work)
+        If Not pending.AsyncWaitHandle.WaitOne(20000) Then
+            Throw New TimeoutException("the window is held by: " & String.Join(", ", Dialogs().Select(Function(f) Text(f))))
+        End If
+        Return CType(Box.EndInvoke(pending), T)
     End Function
 
     Public Sub Act(work As Action)
-        Box.Invoke(work)
+        Read(Function() As Object
+                 work()
+                 Return Nothing
+             End Function)
     End Sub
 
     ' Starts work on the UI thread without waiting: for work that opens a dialog.
@@ -60,18 +67,46 @@ Public NotInheritable Class RunningApp
                  Invoke(Box.User_Answer, New Object() {New KeyPressEventArgs(key)}))
     End Sub
 
+    ' Types an answer and presses Enter, as the player does.
+    Public Sub Type(answer As String)
+        Act(Sub() Box.User_Answer.Text = answer)
+        Press(ChrW(13))
+    End Sub
+
+    ' Asks all twenty questions, two from each category, and answers each right with what the program holds.
+    Public Sub PlayAllQuestions()
+        Dim b = Box
+        For Each category In {b.Comp_Cat_Butt, b.Game_Cat_Butt, b.His_Cat_Butt, b.Lit_Cat_Butt, b.Mat_Cat_Butt,
+                              b.Mov_Cat_Butt, b.Rid_Cat_Butt, b.Sci_Cat_Butt, b.Surv_Cat_Butt, b.Mus_Cat_Butt}
+            For round = 1 To 2
+                Act(Sub() category.PerformClick())
+                Type(Read(Function() b.Label8.Text))
+            Next
+        Next
+        Assert.StartsWith("You have answered all of the questions", Answer(DialogResult.OK))
+    End Sub
+
     ' Waits for the next message box or input box, types into it, answers it and returns its message.
     Public Function Answer(result As DialogResult, Optional typed As String = Nothing) As String
-        Dim dialog = WaitFor(Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal))
+        Dim dialog = WaitFor(Function() Dialogs().FirstOrDefault())
         Dim message As String = Nothing
         dialog.Invoke(Sub()
-                          Dim field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                          message = If(field IsNot Nothing, CStr(field.GetValue(dialog)), dialog.Controls.OfType(Of Label)().First().Text)
+                          message = Text(dialog)
                           If typed IsNot Nothing Then dialog.Controls.OfType(Of TextBox)().First().Text = typed
                           dialog.DialogResult = result
                       End Sub)
-        WaitFor(Function() Not Application.OpenForms.OfType(Of Form)().Contains(dialog))
+        WaitFor(Function() Not Dialogs().Contains(dialog))
         Return message
+    End Function
+
+    Private Shared Function Dialogs() As IEnumerable(Of Form)
+        Return Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
+    End Function
+
+    ' The message of a message box (kept in a private field under Mono), else the prompt of an input box.
+    Private Shared Function Text(dialog As Form) As String
+        Dim field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(field IsNot Nothing, CStr(field.GetValue(dialog)), dialog.Controls.OfType(Of Label)().First().Text)
     End Function
 
     Public ReadOnly Property Ended As Boolean
@@ -81,9 +116,11 @@ Public NotInheritable Class RunningApp
     End Property
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If ui.IsAlive AndAlso Application.OpenForms.Count > 0 Then
-            Application.OpenForms(0).BeginInvoke(Sub() Application.OpenForms.OfType(Of Form)().ToList().ForEach(Sub(f) f.Close()))
-        End If
+        Do While ui.IsAlive AndAlso Application.OpenForms.Count > 0
+            Dim f = Application.OpenForms(Application.OpenForms.Count - 1)
+            f.BeginInvoke(Sub() If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close())
+            Thread.Sleep(200)
+        Loop
         ui.Join(10000)
         IO.File.Delete(Asked)
     End Sub
