@@ -31,7 +31,9 @@ Public NotInheritable Class RunningApp
         Do
             Dim found = probe()
             If found IsNot Nothing AndAlso Not found.Equals(False) Then Return found
-            If DateTime.Now > until Then Throw New TimeoutException("waited " & seconds & "s in vain")
+            If DateTime.Now > until Then
+                Throw New TimeoutException("waited " & seconds & "s in vain; open: " & String.Join(" | ", Application.OpenForms.OfType(Of Form)().Select(Function(f) f.Text)))
+            End If
             Thread.Sleep(50)
         Loop
     End Function
