@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ' Runs the program as its My.MyApplication does, on a UI thread of its own, and lets a test work its windows.
 Public NotInheritable Class RunningApp
     Implements IDisposable

@@ -1,20 +1,8 @@
 ' Stand-in for automation.whatismyip.com, which the game asks for the player's address: it answers any
 ' HTTP GET with the caller's own address as plain text, taken from the connection.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 Public Class AddressServer
-    Public Shared Sub Serve(port As Integer)
-        Dim listener As New TcpListener(IPAddress.Loopback, port)
-        listener.Start()
-        Do
-            Dim client = listener.AcceptTcpClient()
-            Task.Run(Sub() Answer(client))
-        Loop
-    End Sub
-
-    Private Shared Sub Answer(client As TcpClient)
+    Public Shared Sub Answer(client As TcpClient)
         Using client
             Dim stream = client.GetStream()
             Dim reader As New StreamReader(stream)

@@ -1,11 +1,6 @@
 ' Stand-in for the mail server smtp.mail.example that the game sends scores and suggestions to: EHLO, STARTTLS,
 ' AUTH LOGIN or PLAIN (it accepts the login it is given), MAIL, RCPT and DATA. Each message it receives is saved
 ' whole as a file in its mail folder.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Security
-Imports System.Net.Sockets
-Imports System.Security.Cryptography.X509Certificates
 
 Public Class MailServer
     Private ReadOnly folder As String
@@ -18,16 +13,7 @@ Public Class MailServer
         Me.certificate = certificate
     End Sub
 
-    Public Sub Serve(port As Integer)
-        Dim listener As New TcpListener(IPAddress.Loopback, port)
-        listener.Start()
-        Do
-            Dim client = listener.AcceptTcpClient()
-            Task.Run(Sub() Converse(client))
-        Loop
-    End Sub
-
-    Private Sub Converse(client As TcpClient)
+    Public Sub Converse(client As TcpClient)
         Using client
             Dim stream As Stream = client.GetStream()
             Dim reader As New StreamReader(stream, Latin1)
