@@ -115,11 +115,12 @@ Public NotInheritable Class RunningApp
     End Property
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Do While ui.IsAlive AndAlso Application.OpenForms.Count > 0
+        For tries = 1 To 50
+            If Not ui.IsAlive OrElse Application.OpenForms.Count = 0 Then Exit For
             Dim f = Application.OpenForms(Application.OpenForms.Count - 1)
             f.BeginInvoke(Sub() If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close())
             Thread.Sleep(200)
-        Loop
+        Next
         ui.Join(10000)
         IO.File.Delete(Asked)
     End Sub
