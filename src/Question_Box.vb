@@ -12,6 +12,8 @@ Public Class Question_Box
     Private Sub Submit_Score_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Submit_Score_Butt.Click
 
 
+        On Error GoTo Errorhandler
+
         Dim NewLine As String = vbNewLine
         Dim nwInterface As Net.NetworkInformation.NetworkInterface
 
@@ -116,11 +118,13 @@ Public Class Question_Box
             SmtpServer.EnableSsl = True
 
             SmtpServer.Credentials = New _
-                Net.NetworkCredential("noreply@mail.example", "SMTP_PASSWORD")
+                Net.NetworkCredential("noreply@mail.example", Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
 
             SmtpServer.Port = "5125"
 
             SmtpServer.Send(email_message)
+            SmtpServer.Dispose()
+            email_message.Dispose()
             MsgBox("You have submitted your score of : " & Final_Score & " to the Trivia Monster email bank. Your score will be downloaded and your results calculated at tally time.", MsgBoxStyle.Information, "Score Submitted Succesfully!")
             QB.Text = QB.Text & "Your score has been submitted succesfully. Thanks again for playing, and good luck!"
 
@@ -131,6 +135,10 @@ Public Class Question_Box
             MsgBox("This function is disabled until all questions have been answered. Please also make sure your internet connection is active for the email submission.")
 
         End If
+        Exit Sub
+
+Errorhandler:
+        MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description, MsgBoxStyle.Exclamation, "An error has occurred")
 
     End Sub
 
@@ -398,6 +406,8 @@ yesitis: 'Begin question selection process
 
                 If besaveed(I_Line) = validate Then
                     Confirm = True
+                    max = max + 1
+                    If max > 3000 Then Exit Function
                     GoTo yesitis
                 Else
 
@@ -451,6 +461,7 @@ yesitis: 'Begin question selection process
                 QuestionS(I_Line) = Reader_Questions.ReadLine()
                 I_Line = I_Line + 1
             Loop Until QuestionS(I_Line - 1) = Nothing
+            Reader_Questions.Close()
 
             For Line_number = 0 To QuestionS(foundindex).Length - 1
                 SasEDne = Microsoft.VisualBasic.Right(QuestionS(foundindex), QuestionS(foundindex).Length - Line_number)
@@ -508,6 +519,8 @@ ErrorSub:
     End Function
 
     Private Sub Suggest_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Suggest_Butt.Click
+
+        On Error GoTo Errorhandler
 
         MsgBox("Please make sure your internet connection is active for the email submission. You can also use this function to challenge questions. This may help your and help streamline the question files for the members.", MsgBoxStyle.Information, "No Code Yet...")
 
@@ -629,18 +642,19 @@ ErrorSub:
         SmtpServer.EnableSsl = True
 
         SmtpServer.Credentials = New _
-            Net.NetworkCredential("noreply@mail.example", "SMTP_PASSWORD")
+            Net.NetworkCredential("noreply@mail.example", Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
 
         SmtpServer.Port = "5125"
 
         SmtpServer.Send(email_message)
-
-        On Error GoTo Errorhandler
+        SmtpServer.Dispose()
+        email_message.Dispose()
 
         MsgBox("Your suggesstion has been succesfully emailed to the Admin Team.... Thank you for your suggestion. We will take it under consideration.")
         Exit Sub
 
 Errorhandler:
+        MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description, MsgBoxStyle.Exclamation, "An error has occurred")
 
     End Sub
 
@@ -674,6 +688,7 @@ Errorhandler:
         If ((QB.Text <> "WRONG ANSWER! NO GIFTS LEFT...") And _
            (QB.Text <> "WRONG ANSWER! GIFT USED...") And _
            (QB.Text <> "CORRECT ANSWER!") And _
+           (QB.Text <> "Out of time!") And _
            (QB.Text <> "")) AndAlso e.KeyChar = ChrW(13) Then
             If User_Answer.Text = Label8.Text Then
 

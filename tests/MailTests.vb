@@ -10,6 +10,22 @@ Public Class MailTests
         Return IO.File.ReadAllText(RunningApp.WaitFor(Function() Mails().Except(before).SingleOrDefault(), 10))
     End Function
 
+    ' Clicks the button with the address lookup unreachable and the mail server's certificate refused, answers the
+    ' notice that comes first and returns the message that follows it.
+    Private Shared Function ErrorWithServersDown(app As RunningApp, button As Button) As String
+        Dim proxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function() False
+        Try
+            app.Click(button)
+            app.Answer(DialogResult.OK)
+            Return app.Answer(DialogResult.OK)
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
+        End Try
+    End Function
+
     <Fact>
     Public Sub SubmitScore_BeforeTwentyAnswers_IsDisabledAndMailsNothing()
         Using app As New RunningApp()
@@ -35,6 +51,27 @@ Public Class MailTests
             Assert.Contains("Member ID # None", mail)
             Assert.EndsWith("FINAL SCORE: " & score, mail.TrimEnd())
             Assert.EndsWith("Your score has been submitted succesfully. Thanks again for playing, and good luck!", app.Read(Function() app.Box.QB.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SubmitScore_MailServerRefused_SaysSoAndKeepsTheGame()
+        Using app As New RunningApp()
+            app.PlayAllQuestions()
+            Dim before = Mails()
+            Assert.StartsWith("An error # ", ErrorWithServersDown(app, app.Box.Submit_Score_Butt))
+            Assert.DoesNotContain("submitted succesfully", app.Read(Function() app.Box.QB.Text))
+            Assert.Equal(before, Mails())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Suggestion_AddressLookupDown_SaysSoBeforeAskingAndKeepsTheGame()
+        Using app As New RunningApp()
+            Dim before = Mails()
+            Assert.StartsWith("An error # ", ErrorWithServersDown(app, app.Box.Suggest_Butt))
+            Assert.True(app.Read(Function() app.Box.Visible))
+            Assert.Equal(before, Mails())
         End Using
     End Sub
 

@@ -26,6 +26,15 @@ Public Class RoundTests
     End Sub
 
     <Fact>
+    Public Sub Category_AllElevenAskedBefore_AsksNothingAndKeepsTheWindowAnswering()
+        Using app As New RunningApp()
+            IO.File.WriteAllLines(RunningApp.Asked, Enumerable.Range(1, 11).Select(Function(n) "MATH, " & n))
+            app.Act(Sub() app.Box.Mat_Cat_Butt.PerformClick())
+            Assert.Equal({"", "0", "2"}, app.Read(Function() {app.Box.QB.Text, app.Box.QA.Text, app.Box.Enum_Math.Text}))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Category_UsedUp_ShowsMaxedOutAndAsksNothing()
         Using app As New RunningApp()
             app.Act(Sub() app.Box.Rid_Cat_Butt.PerformClick())
@@ -68,6 +77,8 @@ Public Class RoundTests
             RunningApp.WaitFor(Function() app.Read(Function() app.Box.QB.Text) = "Out of time!", 30)
             Assert.Equal({"Out of time!", "0", "1", "0", "3", "25"}, Counters(app))
             Assert.False(app.Read(Function() app.Box.Game_Timer.Enabled))
+            app.Type(app.Read(Function() app.Box.Label8.Text))
+            Assert.Equal({"Out of time!", "0", "1", "0", "3", "25"}, Counters(app))
         End Using
     End Sub
 
