@@ -335,17 +335,16 @@ Errorhandler:
 
         On Error GoTo ErrorSub
 
-        Dim Book As String
+        Dim Question_Text As String
         Dim FileDir As String
-        Dim Readr As System.IO.StreamReader
+        Dim Reader_Questions As System.IO.StreamReader
         Dim foundindex As Integer
         Dim my_Question As String
-        Dim SasEDne
-        Dim Word
-        Dim Line_number As Integer
-        Dim fullquestion As String
+        Dim Letter
+        Dim Letter_Code
+        Dim Position As Integer
+        Dim Answer_Text As String
         Dim Reader As System.IO.StreamReader
-        Dim I As Integer
         Dim validate As String
 
         Dim NewLine As String = vbNewLine
@@ -360,8 +359,8 @@ Errorhandler:
 
 
             Dim index As Integer
-            Dim besaveed(100) As String
-            Dim line_2 As String
+            Dim Asked_List(100) As String
+            Dim Asked_Line As String
             Dim max As Integer
 
             index = 0
@@ -376,11 +375,11 @@ Errorhandler:
                 Reader = New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\asked.txt")
 
                 Do
-                    line_2 = Reader.ReadLine()
+                    Asked_Line = Reader.ReadLine()
 
-                    besaveed(index) = line_2
+                    Asked_List(index) = Asked_Line
                     index = index + 1
-                Loop Until line_2 = Nothing
+                Loop Until Asked_Line = Nothing
                 Reader.Close()
 
             Else
@@ -389,7 +388,7 @@ Errorhandler:
 
             End If
 
-            Readr = New System.IO.StreamReader(FileDir & ".QUS")
+            Reader_Questions = New System.IO.StreamReader(FileDir & ".QUS")
 
 
 yesitis: 'Begin question selection process
@@ -397,14 +396,13 @@ yesitis: 'Begin question selection process
 
             validate = Pick_Cat & ", " & CStr(foundindex)
 
-            Dim AnswerFile(100) As String
+            Dim Question_Lines(100) As String
             Dim I_Line As Integer = 0
-            I = 0
 
 
             For I_Line = 0 To index - 1
 
-                If besaveed(I_Line) = validate Then
+                If Asked_List(I_Line) = validate Then
                     Confirm = True
                     max = max + 1
                     If max > 3000 Then Exit Function
@@ -419,66 +417,64 @@ yesitis: 'Begin question selection process
             Next I_Line
 
             I_Line = 0
-            I = 0
 
             Do
-                AnswerFile(I_Line) = Readr.ReadLine()
+                Question_Lines(I_Line) = Reader_Questions.ReadLine()
                 I_Line = I_Line + 1
                 max = max + 1
 
-            Loop Until AnswerFile(I_Line - 1) = Nothing
+            Loop Until Question_Lines(I_Line - 1) = Nothing
 
 
             If max > 3000 Then
                 Exit Function
             End If
 
-            If AnswerFile(foundindex) = "" Then
+            If Question_Lines(foundindex) = "" Then
 
                 GoTo yesitis
             End If
 
-            For Line_number = 0 To AnswerFile(foundindex).Length - 1
-                SasEDne = Microsoft.VisualBasic.Right(AnswerFile(foundindex), AnswerFile(foundindex).Length - Line_number)
-                SasEDne = Microsoft.VisualBasic.Left(SasEDne, 1)
-                Word = Asc(SasEDne)
-                Word = Word - 117
-                Book = Book & Chr(Word)
-            Next Line_number
+            For Position = 0 To Question_Lines(foundindex).Length - 1
+                Letter = Microsoft.VisualBasic.Right(Question_Lines(foundindex), Question_Lines(foundindex).Length - Position)
+                Letter = Microsoft.VisualBasic.Left(Letter, 1)
+                Letter_Code = Asc(Letter)
+                Letter_Code = Letter_Code - 117
+                Question_Text = Question_Text & Chr(Letter_Code)
+            Next Position
 
             my_Question = Pick_Cat & ", " & foundindex & NewLine
 
             My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\asked.txt", my_Question, True)
 
             I_Line = 0
-            I = 0
 
 
-            Dim Reader_Questions As New System.IO.StreamReader(FileDir & ".ASR")
-            Dim QuestionS(100) As String
+            Dim Reader_Answers As New System.IO.StreamReader(FileDir & ".ASR")
+            Dim Answer_Lines(100) As String
 
             Do
-                QuestionS(I_Line) = Reader_Questions.ReadLine()
+                Answer_Lines(I_Line) = Reader_Answers.ReadLine()
                 I_Line = I_Line + 1
-            Loop Until QuestionS(I_Line - 1) = Nothing
+            Loop Until Answer_Lines(I_Line - 1) = Nothing
+            Reader_Answers.Close()
+
+            For Position = 0 To Answer_Lines(foundindex).Length - 1
+                Letter = Microsoft.VisualBasic.Right(Answer_Lines(foundindex), Answer_Lines(foundindex).Length - Position)
+                Letter = Microsoft.VisualBasic.Left(Letter, 1)
+                Letter_Code = Asc(Letter)
+                Letter_Code = Letter_Code - 117
+                Answer_Text = Answer_Text & Chr(Letter_Code)
+            Next Position
+            Label8.Text = Answer_Text
+
             Reader_Questions.Close()
 
-            For Line_number = 0 To QuestionS(foundindex).Length - 1
-                SasEDne = Microsoft.VisualBasic.Right(QuestionS(foundindex), QuestionS(foundindex).Length - Line_number)
-                SasEDne = Microsoft.VisualBasic.Left(SasEDne, 1)
-                Word = Asc(SasEDne)
-                Word = Word - 117
-                fullquestion = fullquestion & Chr(Word)
-            Next Line_number
-            Label8.Text = fullquestion
-
-            Readr.Close()
-
-            If Book = "" Then
+            If Question_Text = "" Then
                 GoTo yesitis
 
             Else
-                QB.Text = Book
+                QB.Text = Question_Text
 
                 Me.Game_Timer.Enabled = True
                 User_Answer.Focus()
@@ -513,7 +509,6 @@ yesitis: 'Begin question selection process
 
 
 ErrorSub:
-        Dim number = Err.Number
         MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description, MsgBoxStyle.Exclamation, "An error has occurred")
 
     End Function
