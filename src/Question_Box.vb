@@ -120,7 +120,7 @@ Public Class Question_Box
             SmtpServer.Credentials = New _
                 Net.NetworkCredential("noreply@mail.example", Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
 
-            SmtpServer.Port = "5125"
+            SmtpServer.Port = 5125
 
             SmtpServer.Send(email_message)
             SmtpServer.Dispose()
@@ -145,8 +145,8 @@ Errorhandler:
 
     Private Sub Exit_App_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exit_App_Butt.Click
 
-        Dim Exit_Program As String = MsgBox("Would you really like to exit Trivia Monster?", MsgBoxStyle.YesNo, "Confirm Exit Instruction")
-        If Exit_Program = 6 Then
+        Dim Exit_Program As MsgBoxResult = MsgBox("Would you really like to exit Trivia Monster?", MsgBoxStyle.YesNo, "Confirm Exit Instruction")
+        If Exit_Program = MsgBoxResult.Yes Then
             Dim Detect As Boolean
             Dim NewLine As String = vbNewLine
 
@@ -615,14 +615,14 @@ ErrorSub:
 
 
         Dim Q As String
-        Dim makesure As String
+        Dim makesure As MsgBoxResult
 
         Do
             Q = InputBox("What is your suggestion?", "Make Suggestion...")
             suggestions = suggestions & NewLine & Q
 
             makesure = MsgBox("Is there anything else you would like to add to your suggestion?", MsgBoxStyle.YesNo, "Add More To Suggestion?")
-        Loop Until makesure = 7
+        Loop Until makesure = MsgBoxResult.No
 
 
         Body = Body & "======================================"
@@ -639,7 +639,7 @@ ErrorSub:
         SmtpServer.Credentials = New _
             Net.NetworkCredential("noreply@mail.example", Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
 
-        SmtpServer.Port = "5125"
+        SmtpServer.Port = 5125
 
         SmtpServer.Send(email_message)
         SmtpServer.Dispose()
