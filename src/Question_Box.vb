@@ -147,12 +147,10 @@ Errorhandler:
 
         Dim Exit_Program As MsgBoxResult = MsgBox("Would you really like to exit Trivia Monster?", MsgBoxStyle.YesNo, "Confirm Exit Instruction")
         If Exit_Program = MsgBoxResult.Yes Then
-            Dim Detect As Boolean
             Dim NewLine As String = vbNewLine
 
 
-            Detect = System.IO.File.Exists(My.Application.Info.DirectoryPath & "\asked.txt")
-            If Detect = True Then
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\asked.txt") Then
                 System.IO.File.Delete(My.Application.Info.DirectoryPath & "\asked.txt")
 
             End If
@@ -166,8 +164,6 @@ Errorhandler:
     'Comp Button
     Private Sub Comp_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comp_Cat_Butt.Click
 
-        Dim ComputerCat As String
-        ComputerCat = "COMPUTERS"
 
         If Enum_Comp.Text <= 0 Then
 
@@ -175,15 +171,13 @@ Errorhandler:
 
         Else
 
-            Call Question_Master(ComputerCat)
+            Call Question_Master("COMPUTERS")
 
         End If
     End Sub
     'Game Button
     Private Sub Game_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Game_Cat_Butt.Click
 
-        Dim GameCat As String
-        GameCat = "GAMES"
 
 
         If Enum_Game.Text <= 0 Then
@@ -192,7 +186,7 @@ Errorhandler:
 
         Else
 
-            Call Question_Master(GameCat)
+            Call Question_Master("GAMES")
 
         End If
 
@@ -200,15 +194,13 @@ Errorhandler:
     'History Button
     Private Sub His_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles His_Cat_Butt.Click
 
-        Dim HisCat As String
-        HisCat = "HISTORY"
 
 
         If Enum_History.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(HisCat)
+            Call Question_Master("HISTORY")
 
         End If
 
@@ -216,8 +208,6 @@ Errorhandler:
     'Literature Button
     Private Sub Lit_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lit_Cat_Butt.Click
 
-        Dim LitCat As String
-        LitCat = "LITERATURE"
 
         If Enum_Lit.Text <= 0 Then
 
@@ -225,7 +215,7 @@ Errorhandler:
 
         Else
 
-            Call Question_Master(LitCat)
+            Call Question_Master("LITERATURE")
 
         End If
 
@@ -233,15 +223,13 @@ Errorhandler:
     'Riddle Category
     Private Sub Rid_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rid_Cat_Butt.Click
 
-        Dim Ridcat As String
-        Ridcat = "RIDDLES"
 
 
         If Enum_Rid.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Ridcat)
+            Call Question_Master("RIDDLES")
 
         End If
 
@@ -252,15 +240,13 @@ Errorhandler:
     'Math Category
     Private Sub Mat_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mat_Cat_Butt.Click
 
-        Dim Mathcat As String
-        Mathcat = "MATH"
 
 
         If Enum_Math.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Mathcat)
+            Call Question_Master("MATH")
 
         End If
 
@@ -268,14 +254,12 @@ Errorhandler:
     'Movie Category
     Private Sub Mov_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mov_Cat_Butt.Click
 
-        Dim Movcat As String
-        Movcat = "MOVIES"
 
         If Enum_Movie.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Movcat)
+            Call Question_Master("MOVIES")
 
         End If
 
@@ -284,14 +268,12 @@ Errorhandler:
     Private Sub Surv_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Surv_Cat_Butt.Click
 
 
-        Dim Survcat As String
-        Survcat = "SURVIVAL"
 
         If Enum_Surv.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Survcat)
+            Call Question_Master("SURVIVAL")
 
         End If
 
@@ -300,14 +282,12 @@ Errorhandler:
     Private Sub Sci_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sci_Cat_Butt.Click
 
 
-        Dim Scicat As String
-        Scicat = "SCIENCE"
 
         If Enum_Sci.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Scicat)
+            Call Question_Master("SCIENCE")
 
         End If
 
@@ -317,15 +297,13 @@ Errorhandler:
     Private Sub Mus_Cat_Butt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mus_Cat_Butt.Click
 
 
-        Dim Muscat As String
-        Muscat = "MUSIC"
 
 
         If Enum_Music.Text <= 0 Then
             Maxed_Out.Show()
         Else
 
-            Call Question_Master(Muscat)
+            Call Question_Master("MUSIC")
 
         End If
 
