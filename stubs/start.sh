@@ -15,7 +15,9 @@ if [ ! -f "$run/cert.pem" ]; then
     -inkey "$run/key.pem" -in "$run/cert.pem" -out "$run/cert.p12"
 fi
 trusted=/usr/local/share/ca-certificates/smtp.mail.example.crt
+fresh=
 if ! cmp -s "$run/cert.pem" "$trusted"; then
+  fresh=1
   cp "$run/cert.pem" "$trusted"
   update-ca-certificates > /dev/null 2>&1
   # its Mono hook drops a replaced certificate of the same name; a second sync adds the new one
@@ -24,7 +26,10 @@ fi
 grep -q " smtp.mail.example automation.whatismyip.com" /etc/hosts ||
   echo "127.0.0.1 smtp.mail.example automation.whatismyip.com" >> /etc/hosts
 listening() { (exec 3<> "/dev/tcp/127.0.0.1/$1") 2> /dev/null; }
-if ! listening 5125 || ! listening 80; then
+if [ -n "$fresh" ] || ! listening 5125 || ! listening 80; then
+  # stand-ins still running from another checkout serve another certificate
+  pkill -f StandIns.exe || true
+  for _ in $(seq 50); do listening 5125 || listening 80 || break; sleep 0.2; done
   dotnet build "$here/StandIns" -v q -nologo > "$run/build.log"
   setsid nohup mono "$here/StandIns/bin/Debug/net48/StandIns.exe" /tmp/trivia-mail "$run/cert.p12" \
     < /dev/null > "$run/standins.log" 2>&1 &
